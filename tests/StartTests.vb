@@ -1,6 +1,6 @@
 Public Class StartTests
 
-    'J1: the built program starts under Mono and its main window keeps it running
+    'the built program starts under Mono and its main window keeps it running
     <Fact>
     Public Sub ProgramStartsAndKeepsRunning()
         Dim program = Process.Start("mono", """" & GetType(frmTicTacToe).Assembly.Location & """")

@@ -44,7 +44,7 @@ Public Class WhoGoesFirstTests
         messageBox.Controls.OfType(Of Button)().Single(Function(b) b.Text = button).PerformClick()
     End Sub
 
-    'J2: the button opens the dialog with the current setting checked
+    'the button opens the dialog with the current setting checked
     <Fact>
     Public Sub ButtonOpensDialogWithCurrentSetting()
         Dim checkedX = False
@@ -52,7 +52,7 @@ Public Class WhoGoesFirstTests
         Assert.True(checkedX)
     End Sub
 
-    'J3: Save stores the choice and keeps the dialog open; reopening shows it
+    'Save stores the choice and keeps the dialog open; reopening shows it
     <Fact>
     Public Sub SaveStoresChoiceAndKeepsDialogOpen()
         Dim openAfterSave = False
@@ -70,7 +70,7 @@ Public Class WhoGoesFirstTests
         Assert.True(checkedO)
     End Sub
 
-    'J4: Close with an unsaved change asks first; No keeps the dialog, Yes drops the change
+    'Close with an unsaved change asks first; No keeps the dialog, Yes drops the change
     <Fact>
     Public Sub CloseAsksBeforeDroppingUnsavedChange()
         Dim openAfterNo = False
